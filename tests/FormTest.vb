@@ -19,10 +19,14 @@ Public MustInherit Class FormTest
         Directory.SetCurrentDirectory(_folder)
     End Sub
 
+    ''' <summary>What the dialogs showed while the last form opened.</summary>
+    Protected Shown As List(Of String)
+
     Protected Function Open(Of T As {Form, New})(ParamArray answers() As String) As T
         Dim form As New T()
         _forms.Add(form)
-        Answer(AddressOf form.Show, answers)
+        Shown = Answer(AddressOf form.Show, answers)
+
         Return form
     End Function
 
@@ -69,6 +73,34 @@ Public MustInherit Class FormTest
         End Try
         Assert.Empty(pending)
         Return shown
+    End Function
+
+    ''' <summary>
+    ''' Runs the action, which prints to the default printer (CUPS-PDF), and returns the text of
+    ''' the page that lands in ~/PDF.
+    ''' </summary>
+    Protected Shared Function Printed(action As Action) As String
+        Dim folder = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        WaitForPrinter()
+        Dim start = Date.UtcNow.AddSeconds(-1)
+        Assert.Empty(Answer(action))
+        WaitForPrinter()
+        Dim pdf = New DirectoryInfo(folder).GetFiles("*.pdf").Where(Function(f) f.LastWriteTimeUtc > start).OrderBy(Function(f) f.LastWriteTimeUtc).Last()
+        Return Run("pdftotext", "-layout """ & pdf.FullName & """ -")
+    End Function
+
+    Private Shared Sub WaitForPrinter()
+        For i = 1 To 300
+            If Run("lpstat", "-o") = "" Then Return
+            Threading.Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("The printer did not finish its jobs")
+    End Sub
+
+    Private Shared Function Run(command As String, arguments As String) As String
+        Using program = Process.Start(New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return program.StandardOutput.ReadToEnd()
+        End Using
     End Function
 
     Private Shared Function Controls(Of T As Control)(parent As Control) As IEnumerable(Of T)
