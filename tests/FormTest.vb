@@ -26,7 +26,6 @@ Public MustInherit Class FormTest
         Dim form As New T()
         _forms.Add(form)
         Shown = Answer(AddressOf form.Show, answers)
-
         Return form
     End Function
 
@@ -42,7 +41,9 @@ Public MustInherit Class FormTest
     ''' <summary>
     ''' Runs the action while answering, in turn, each dialog that it opens: an answer names the
     ''' button to click, or "=text" types text into the dialog's box and clicks OK. Returns what
-    ''' each dialog showed: a message box its message, an input box the text it offered.
+    ''' each dialog showed: a message box its message, an input box the text it offered. A
+    ''' dialog that no answer is left for is closed, and what it showed is returned all the same.
+
     ''' </summary>
     Protected Shared Function Answer(action As Action, ParamArray answers() As String) As List(Of String)
         Dim shown As New List(Of String)
