@@ -35,11 +35,11 @@ Public Class HangmanTests
     <Fact>
     Public Sub RightLettersFillTheWord()
         Answer(AddressOf Menu(0).PerformClick, "=APPLE")
-        Guess("P").ForEach(Sub(m) Assert.Fail(m))
+        Assert.Empty(Guess("P"))
         Assert.Equal("-PP--", Text("WordLabel"))
         Assert.False(Find(Of Label)(_form, "PLabel").Visible)
 
-        Guess("AL").ForEach(Sub(m) Assert.Fail(m))
+        Assert.Empty(Guess("AL"))
         Assert.Equal({"Great guessing!"}, Guess("E"))
         Assert.Equal("APPLE", Text("WordLabel"))
         Assert.Equal("0", Text("IncorrectGuessLabel"))
@@ -48,7 +48,7 @@ Public Class HangmanTests
     <Fact>
     Public Sub ThirdWrongLetterEndsTheGame()
         Answer(AddressOf Menu(0).PerformClick, "=APPLE")
-        Guess("ZX").ForEach(Sub(m) Assert.Fail(m))
+        Assert.Empty(Guess("ZX"))
         Assert.Equal("2", Text("IncorrectGuessLabel"))
 
         Assert.Equal({"Sorry, the word is APPLE"}, Guess("Q"))
