@@ -30,6 +30,10 @@ Public Class HangmanTests
         Assert.Equal("-----", Text("WordLabel"))
         Assert.Equal("0", Text("IncorrectGuessLabel"))
         Assert.True(Find(Of Label)(_form, "ZLabel").Visible)
+
+        Answer(AddressOf Menu(0).PerformClick, "=pear", "OK")
+        Assert.Empty(Guess("P"))
+        Assert.Equal("-PP--", Text("WordLabel"))
     End Sub
 
     <Fact>
@@ -43,6 +47,10 @@ Public Class HangmanTests
         Assert.Equal({"Great guessing!"}, Guess("E"))
         Assert.Equal("APPLE", Text("WordLabel"))
         Assert.Equal("0", Text("IncorrectGuessLabel"))
+
+        Assert.Empty(Guess("ZXQ"))
+        Assert.Equal("APPLE", Text("WordLabel"))
+        Assert.Equal("0", Text("IncorrectGuessLabel"))
     End Sub
 
     <Fact>
@@ -53,6 +61,10 @@ Public Class HangmanTests
 
         Assert.Equal({"Sorry, the word is APPLE"}, Guess("Q"))
         Assert.Equal("Game Over", Text("WordLabel"))
+
+        Assert.Empty(Guess("PY"))
+        Assert.Equal("Game Over", Text("WordLabel"))
+        Assert.Equal("3", Text("IncorrectGuessLabel"))
     End Sub
 
     <Fact>

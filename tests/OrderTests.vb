@@ -66,6 +66,14 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Public Sub NoBoxOrLabelCoversAnother()
+        Dim controls = _form.Controls.Cast(Of Control)()
+        Assert.Empty(From one In controls From other In controls
+                     Where one IsNot other AndAlso one.Bounds.IntersectsWith(other.Bounds)
+                     Select one.Name & " / " & other.Name)
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheForm()
         Find(Of Button)(_form, "ExitButton").PerformClick()
         Assert.True(_form.IsDisposed)

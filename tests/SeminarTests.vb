@@ -55,6 +55,12 @@ Public Class SeminarTests
         Click("Display")
         Assert.Equal("Ann Lee", Box("Participant").Text)
         Assert.Equal("Acme", Box("Company").Text)
+
+        For Each seat In {"3", "9"}
+            Box("Seat").Text = seat
+            Assert.Empty(Click("Display"))
+            Assert.Equal("", Box("Participant").Text & Box("Company").Text)
+        Next
     End Sub
 
     <Fact>

@@ -84,7 +84,7 @@ Partial Class OrderForm
         '
         Me.IdAddressLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdAddressLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdAddressLabel.Location = New System.Drawing.Point(32, 328)
+        Me.IdAddressLabel.Location = New System.Drawing.Point(32, 368)
         Me.IdAddressLabel.Name = "IdAddressLabel"
         Me.IdAddressLabel.Size = New System.Drawing.Size(128, 23)
         Me.IdAddressLabel.TabIndex = 19
@@ -112,7 +112,7 @@ Partial Class OrderForm
         '
         'ZipTextBox
         '
-        Me.ZipTextBox.Location = New System.Drawing.Point(264, 392)
+        Me.ZipTextBox.Location = New System.Drawing.Point(264, 472)
         Me.ZipTextBox.Name = "ZipTextBox"
         Me.ZipTextBox.Size = New System.Drawing.Size(160, 26)
         Me.ZipTextBox.TabIndex = 11
@@ -123,7 +123,7 @@ Partial Class OrderForm
         Me.IdTotalBoardsLabel.AutoSize = True
         Me.IdTotalBoardsLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdTotalBoardsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdTotalBoardsLabel.Location = New System.Drawing.Point(32, 488)
+        Me.IdTotalBoardsLabel.Location = New System.Drawing.Point(32, 528)
         Me.IdTotalBoardsLabel.Name = "IdTotalBoardsLabel"
         Me.IdTotalBoardsLabel.Size = New System.Drawing.Size(169, 20)
         Me.IdTotalBoardsLabel.TabIndex = 25
@@ -141,7 +141,7 @@ Partial Class OrderForm
         '
         Me.MessageLabel.BackColor = System.Drawing.Color.Transparent
         Me.MessageLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold)
-        Me.MessageLabel.Location = New System.Drawing.Point(56, 560)
+        Me.MessageLabel.Location = New System.Drawing.Point(56, 600)
         Me.MessageLabel.Name = "MessageLabel"
         Me.MessageLabel.Size = New System.Drawing.Size(344, 80)
         Me.MessageLabel.TabIndex = 28
@@ -150,7 +150,7 @@ Partial Class OrderForm
         '
         'ExitButton
         '
-        Me.ExitButton.Location = New System.Drawing.Point(200, 664)
+        Me.ExitButton.Location = New System.Drawing.Point(200, 704)
         Me.ExitButton.Name = "ExitButton"
         Me.ExitButton.Size = New System.Drawing.Size(150, 50)
         Me.ExitButton.TabIndex = 4
@@ -160,7 +160,7 @@ Partial Class OrderForm
         '
         Me.TotalBoardsLabel.BackColor = System.Drawing.Color.Transparent
         Me.TotalBoardsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.TotalBoardsLabel.Location = New System.Drawing.Point(216, 488)
+        Me.TotalBoardsLabel.Location = New System.Drawing.Point(216, 528)
         Me.TotalBoardsLabel.Name = "TotalBoardsLabel"
         Me.TotalBoardsLabel.Size = New System.Drawing.Size(208, 23)
         Me.TotalBoardsLabel.TabIndex = 15
@@ -169,7 +169,7 @@ Partial Class OrderForm
         '
         Me.IdTotalPriceLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdTotalPriceLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdTotalPriceLabel.Location = New System.Drawing.Point(32, 512)
+        Me.IdTotalPriceLabel.Location = New System.Drawing.Point(32, 552)
         Me.IdTotalPriceLabel.Name = "IdTotalPriceLabel"
         Me.IdTotalPriceLabel.Size = New System.Drawing.Size(88, 23)
         Me.IdTotalPriceLabel.TabIndex = 24
@@ -194,7 +194,7 @@ Partial Class OrderForm
         '
         'CalcButton
         '
-        Me.CalcButton.Location = New System.Drawing.Point(8, 664)
+        Me.CalcButton.Location = New System.Drawing.Point(8, 704)
         Me.CalcButton.Name = "CalcButton"
         Me.CalcButton.Size = New System.Drawing.Size(150, 50)
         Me.CalcButton.TabIndex = 2
@@ -202,7 +202,7 @@ Partial Class OrderForm
         '
         'StateTextBox
         '
-        Me.StateTextBox.Location = New System.Drawing.Point(264, 352)
+        Me.StateTextBox.Location = New System.Drawing.Point(264, 432)
         Me.StateTextBox.Name = "StateTextBox"
         Me.StateTextBox.Size = New System.Drawing.Size(160, 26)
         Me.StateTextBox.TabIndex = 9
@@ -220,7 +220,7 @@ Partial Class OrderForm
         '
         Me.IdCityLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdCityLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdCityLabel.Location = New System.Drawing.Point(32, 368)
+        Me.IdCityLabel.Location = New System.Drawing.Point(32, 408)
         Me.IdCityLabel.Name = "IdCityLabel"
         Me.IdCityLabel.Size = New System.Drawing.Size(88, 23)
         Me.IdCityLabel.TabIndex = 20
@@ -228,7 +228,7 @@ Partial Class OrderForm
         '
         'AddressTextBox
         '
-        Me.AddressTextBox.Location = New System.Drawing.Point(216, 312)
+        Me.AddressTextBox.Location = New System.Drawing.Point(216, 352)
         Me.AddressTextBox.Name = "AddressTextBox"
         Me.AddressTextBox.Size = New System.Drawing.Size(264, 26)
         Me.AddressTextBox.TabIndex = 6
@@ -236,7 +236,7 @@ Partial Class OrderForm
         '
         'CityTextBox
         '
-        Me.CityTextBox.Location = New System.Drawing.Point(216, 352)
+        Me.CityTextBox.Location = New System.Drawing.Point(216, 392)
         Me.CityTextBox.Name = "CityTextBox"
         Me.CityTextBox.Size = New System.Drawing.Size(160, 26)
         Me.CityTextBox.TabIndex = 7
@@ -246,7 +246,7 @@ Partial Class OrderForm
         '
         Me.TotalPriceLabel.BackColor = System.Drawing.Color.Transparent
         Me.TotalPriceLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.TotalPriceLabel.Location = New System.Drawing.Point(216, 512)
+        Me.TotalPriceLabel.Location = New System.Drawing.Point(216, 552)
         Me.TotalPriceLabel.Name = "TotalPriceLabel"
         Me.TotalPriceLabel.Size = New System.Drawing.Size(88, 23)
         Me.TotalPriceLabel.TabIndex = 16
@@ -263,7 +263,7 @@ Partial Class OrderForm
         '
         'NameTextBox
         '
-        Me.NameTextBox.Location = New System.Drawing.Point(216, 272)
+        Me.NameTextBox.Location = New System.Drawing.Point(216, 312)
         Me.NameTextBox.Name = "NameTextBox"
         Me.NameTextBox.Size = New System.Drawing.Size(160, 26)
         Me.NameTextBox.TabIndex = 8
@@ -293,7 +293,7 @@ Partial Class OrderForm
         '
         Me.IdYellowLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdYellowLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdYellowLabel.Location = New System.Drawing.Point(32, 272)
+        Me.IdYellowLabel.Location = New System.Drawing.Point(32, 312)
         Me.IdYellowLabel.Name = "IdYellowLabel"
         Me.IdYellowLabel.Size = New System.Drawing.Size(88, 23)
         Me.IdYellowLabel.TabIndex = 12
@@ -301,7 +301,7 @@ Partial Class OrderForm
         '
         'ClearButton
         '
-        Me.ClearButton.Location = New System.Drawing.Point(398, 664)
+        Me.ClearButton.Location = New System.Drawing.Point(398, 704)
         Me.ClearButton.Name = "ClearButton"
         Me.ClearButton.Size = New System.Drawing.Size(150, 50)
         Me.ClearButton.TabIndex = 3
@@ -321,7 +321,7 @@ Partial Class OrderForm
         '
         Me.IdStateLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdStateLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdStateLabel.Location = New System.Drawing.Point(32, 352)
+        Me.IdStateLabel.Location = New System.Drawing.Point(32, 432)
         Me.IdStateLabel.Name = "IdStateLabel"
         Me.IdStateLabel.Size = New System.Drawing.Size(88, 23)
         Me.IdStateLabel.TabIndex = 21
@@ -331,7 +331,7 @@ Partial Class OrderForm
         '
         Me.IdZipLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdZipLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdZipLabel.Location = New System.Drawing.Point(32, 392)
+        Me.IdZipLabel.Location = New System.Drawing.Point(32, 472)
         Me.IdZipLabel.Name = "IdZipLabel"
         Me.IdZipLabel.Size = New System.Drawing.Size(88, 23)
         Me.IdZipLabel.TabIndex = 23
@@ -343,7 +343,7 @@ Partial Class OrderForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.LightYellow
         Me.CancelButton = Me.ExitButton
-        Me.ClientSize = New System.Drawing.Size(562, 728)
+        Me.ClientSize = New System.Drawing.Size(562, 768)
         Me.Controls.Add(Me.IdZipLabel)
         Me.Controls.Add(Me.IdStateLabel)
         Me.Controls.Add(Me.IdBlueLabel)

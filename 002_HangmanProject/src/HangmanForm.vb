@@ -48,6 +48,9 @@ Public Class HangmanForm
         Dim i As Integer
         Dim blnIsGuessCorrect As Boolean
 
+        ' With no dash left the word is solved or shows Game Over, so the round is over.
+        If WordLabel.Text.IndexOf("-") = -1 Then Exit Sub
+
         lbl = CType(sender, Label)
         ' Hiding the clicked letter keeps it from being guessed twice.
         lbl.Visible = False
@@ -98,12 +101,14 @@ Public Class HangmanForm
         Const mclngLength As Integer = 5
 
         Dim ctl As Control
+        Dim strWord As String
 
         ' The letter labels hold uppercase text and the comparison is case-sensitive, so the word
-        ' is uppercased.
-        mstrWord = UCase(InputBox("Enter a 5-letter word", "Hangman Game"))
+        ' is uppercased. It replaces the word of the round under way only when it is valid.
+        strWord = UCase(InputBox("Enter a 5-letter word", "Hangman Game"))
 
-        If mstrWord.Length = mclngLength Then
+        If strWord.Length = mclngLength Then
+            mstrWord = strWord
             ' This shows every control again, including letters hidden in the last round.
             For Each ctl In CType(Me, HangmanForm).Controls
                 ctl.Visible = True

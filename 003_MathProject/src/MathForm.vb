@@ -95,7 +95,7 @@ Partial Public Class MathForm
         ' Variables start with the value 0
         Dim number1 As Integer
         Dim number2 As Integer
-        Dim enteredAnswer As Integer
+        Dim enteredAnswer As Double
         Dim correctAnswer As Integer
         Dim TRUE_ As Boolean = True
 
@@ -105,8 +105,9 @@ Partial Public Class MathForm
         ' screen.
         number2 = Val(Num2Label.Text) 'extracting the 2nd number from the Num2Label
         ' Val reads only the leading number, so "12abc" gives 12 and an empty box gives 0. A
-        ' fractional entry is rounded to an Integer.
-        enteredAnswer = Val(AnswerTextBox.Text) 'extracting the entered answer from the AnswerTextBox
+        ' fractional entry is rounded to a whole number, and one too long for an Integer is
+        ' just a wrong answer.
+        enteredAnswer = Math.Round(Val(AnswerTextBox.Text)) 'extracting the entered answer from the AnswerTextBox
 
         ' Calculate the correct answer
         If TRUE_ = AdditionRadioButton.Checked Then

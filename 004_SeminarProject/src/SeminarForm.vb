@@ -158,9 +158,10 @@ Public Class SeminarForm
 
             FileGet(1, Participant, Seat)   'get info; displays names
 
-            ' TrimEnd strips the padding spaces, so a blank record shows as empty boxes.
-            ParticipantTextBox.Text = Participant.strParticipant.TrimEnd()    'trim white space
-            CompanyTextBox.Text = Participant.strCompany.TrimEnd()    'trim white space
+            ' RTrim strips the padding spaces, and gives "" for a field that a seat never written
+            ' leaves empty, so a blank record shows as empty boxes.
+            ParticipantTextBox.Text = RTrim(Participant.strParticipant)    'trim white space
+            CompanyTextBox.Text = RTrim(Participant.strCompany)    'trim white space
             FileClose(1)
         Else    'invalid
             MessageBox.Show("The seat number must be from 1 through 20.", "Seminar Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -229,13 +230,14 @@ Public Class SeminarForm
         Dim YCoordinate As Integer  'integer to hold y coordinate
         Dim StrReport As String     'print the record
         Dim RecRead As ParticipantStruc      'fixed string
+        Dim ReportFont As New Font("courier new", CType(10, Single), FontStyle.Regular)    'one font for the page
 
         XCoordinate = 10    'pixels from left
         YCoordinate = 20    'pixels from top
 
         'heading
         e.Graphics.DrawString("Seminar Participant Report", _
-            New Font("courier new", CType(10, Single), FontStyle.Regular), _
+            ReportFont, _
             Brushes.Black, 200, 10)
 
         'access file
@@ -251,11 +253,12 @@ Public Class SeminarForm
             YCoordinate = YCoordinate + 15  'increment 15 pixels
 
             e.Graphics.DrawString(StrReport, _
-                New Font("courier new", CType(10, Single), FontStyle.Regular), _
+                ReportFont, _
                 Brushes.Black, XCoordinate, YCoordinate)
         Next Seat
 
         FileClose(1)
+        ReportFont.Dispose()
 
     End Sub
 

@@ -2,6 +2,8 @@ Imports System.IO
 
 Public Class CarriageForm
 
+    Private PrintedLines As Integer    'report lines printed on the pages before this one
+
     <System.STAThread()> Public Overloads Shared Sub Main()
         System.Windows.Forms.Application.Run(New CarriageForm)
     End Sub
@@ -83,6 +85,7 @@ Public Class CarriageForm
         Exists = True
 
         If IO.File.Exists("preview.txt") = Exists Then
+            PrintedLines = 0
             ReportPrintDocument.Print()
         Else
             MessageBox.Show("File does not exist.", "Carriage House", _
@@ -97,33 +100,42 @@ Public Class CarriageForm
         Dim X, Y As Integer
         Dim Line As IO.StreamReader
         Dim Line1 As String
+        Dim TitleFont As New Font("courier new", 12)
+        Dim ReportFont As New Font("courier new", 10)
 
         'Format the title and set margin.
         e.Graphics.DrawString("Carriage House Special Events Report", _
-            New Font("courier new", 12), Brushes.Black, 10, 10)
+            TitleFont, Brushes.Black, 10, 10)
 
-        e.Graphics.DrawString("", New Font("courier new", 10), Brushes.Black, 10, 25)
+        e.Graphics.DrawString("", ReportFont, Brushes.Black, 10, 25)
         ' These header columns only line up with the report lines because Courier New gives every
         ' character the same width.
         e.Graphics.DrawString("Event" & Space(25) & "Date" & Space(30) _
-            & "Price", New Font("courier new", 10), Brushes.Black, 10, 40)
+            & "Price", ReportFont, Brushes.Black, 10, 40)
         e.Graphics.DrawString("-----" & Space(25) & "----" & Space(30) _
-            & "-----", New Font("courier new", 10), Brushes.Black, 10, 55)
+            & "-----", ReportFont, Brushes.Black, 10, 55)
 
         Line = IO.File.OpenText("preview.txt")
+        For Count As Integer = 1 To PrintedLines    'skip the lines printed on earlier pages
+            Line.ReadLine()
+        Next
         X = 10
-        ' Lines start below the dashes at 55 and step down by 15. All of them are drawn on this
-        ' one page.
+        ' Lines start below the dashes at 55 and step down by 15. Those that pass the bottom
+        ' margin go on the next page, under the same header.
         Y = 70
 
-        Do While Line.Peek <> -1
+        Do While Line.Peek <> -1 And Y + 15 <= e.MarginBounds.Bottom
             Line1 = Line.ReadLine
-            e.Graphics.DrawString(Line1, New Font("courier new", 10), _
+            e.Graphics.DrawString(Line1, ReportFont, _
                 Brushes.Black, X, Y)
             Y = Y + 15
+            PrintedLines = PrintedLines + 1
         Loop
+        e.HasMorePages = Line.Peek <> -1
 
         Line.Close()
+        TitleFont.Dispose()
+        ReportFont.Dispose()
 
     End Sub
 End Class
