@@ -36,8 +36,8 @@ Partial Class OrderForm
     Friend WithEvents IdRateLabel As System.Windows.Forms.Label
     Friend WithEvents NameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IdPriceLabel As System.Windows.Forms.Label
-    Friend WithEvents IdNameLabel As System.Windows.Forms.Label
     Friend WithEvents IdYellowLabel As System.Windows.Forms.Label
+    Friend WithEvents IdNameLabel As System.Windows.Forms.Label
     Friend WithEvents ClearButton As System.Windows.Forms.Button
     Friend WithEvents IdBlueLabel As System.Windows.Forms.Label
     Friend WithEvents IdStateLabel As System.Windows.Forms.Label
@@ -71,8 +71,8 @@ Partial Class OrderForm
         Me.IdRateLabel = New System.Windows.Forms.Label
         Me.NameTextBox = New System.Windows.Forms.TextBox
         Me.IdPriceLabel = New System.Windows.Forms.Label
-        Me.IdNameLabel = New System.Windows.Forms.Label
         Me.IdYellowLabel = New System.Windows.Forms.Label
+        Me.IdNameLabel = New System.Windows.Forms.Label
         Me.ClearButton = New System.Windows.Forms.Button
         Me.IdBlueLabel = New System.Windows.Forms.Label
         Me.IdStateLabel = New System.Windows.Forms.Label
@@ -279,25 +279,25 @@ Partial Class OrderForm
         Me.IdPriceLabel.TabIndex = 14
         Me.IdPriceLabel.Text = "Price per Board:"
         '
-        'IdNameLabel
-        '
-        Me.IdNameLabel.BackColor = System.Drawing.Color.Transparent
-        Me.IdNameLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdNameLabel.Location = New System.Drawing.Point(32, 192)
-        Me.IdNameLabel.Name = "IdNameLabel"
-        Me.IdNameLabel.Size = New System.Drawing.Size(88, 23)
-        Me.IdNameLabel.TabIndex = 13
-        Me.IdNameLabel.Text = "Yellow:"
-        '
         'IdYellowLabel
         '
         Me.IdYellowLabel.BackColor = System.Drawing.Color.Transparent
         Me.IdYellowLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.IdYellowLabel.Location = New System.Drawing.Point(32, 312)
+        Me.IdYellowLabel.Location = New System.Drawing.Point(32, 192)
         Me.IdYellowLabel.Name = "IdYellowLabel"
         Me.IdYellowLabel.Size = New System.Drawing.Size(88, 23)
-        Me.IdYellowLabel.TabIndex = 12
-        Me.IdYellowLabel.Text = "Name:"
+        Me.IdYellowLabel.TabIndex = 13
+        Me.IdYellowLabel.Text = "Yellow:"
+        '
+        'IdNameLabel
+        '
+        Me.IdNameLabel.BackColor = System.Drawing.Color.Transparent
+        Me.IdNameLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
+        Me.IdNameLabel.Location = New System.Drawing.Point(32, 312)
+        Me.IdNameLabel.Name = "IdNameLabel"
+        Me.IdNameLabel.Size = New System.Drawing.Size(88, 23)
+        Me.IdNameLabel.TabIndex = 12
+        Me.IdNameLabel.Text = "Name:"
         '
         'ClearButton
         '
@@ -348,8 +348,8 @@ Partial Class OrderForm
         Me.Controls.Add(Me.IdStateLabel)
         Me.Controls.Add(Me.IdBlueLabel)
         Me.Controls.Add(Me.ClearButton)
-        Me.Controls.Add(Me.IdYellowLabel)
         Me.Controls.Add(Me.IdNameLabel)
+        Me.Controls.Add(Me.IdYellowLabel)
         Me.Controls.Add(Me.IdPriceLabel)
         Me.Controls.Add(Me.NameTextBox)
         Me.Controls.Add(Me.IdRateLabel)

@@ -51,8 +51,8 @@ Public Class OrderForm
         Static Username As String        ' Declare variable
 
         Dim BOARDS As Integer            ' Number of boards
-        Dim Bluelabel As Integer         ' Blue
-        Dim Yellowlabel As Integer       ' Yellow
+        Dim BlueBoards As Integer        ' Blue boards
+        Dim YellowBoards As Integer      ' Yellow boards
         Dim Price As Single              ' Price per board
         Dim RateSalesTax As Single       ' Sales tax rate
         Dim SalesTax As Single           ' Sales tax amount
@@ -60,15 +60,15 @@ Public Class OrderForm
         Dim AfterTax As Single           ' Amount after tax
 
         ' Convert entered data into numbers
-        Bluelabel = CInt(Val(BlueTextBox.Text))
-        Yellowlabel = CInt(Val(YellowTextBox.Text))
+        BlueBoards = CInt(Val(BlueTextBox.Text))
+        YellowBoards = CInt(Val(YellowTextBox.Text))
         Price = CSng(Val(PriceTextBox.Text))
         RateSalesTax = CSng(Val(RateTextBox.Text))
 
         'Asks the user for their name and stores the name in a variable
         Username = InputBox("Enter the salesperson's name", "Name Entry", Username)
 
-        BOARDS = Bluelabel + Yellowlabel
+        BOARDS = BlueBoards + YellowBoards
 
         ' Example: 3 blue + 2 yellow = 5 boards at 4.00 gives 20.00 before tax; a rate of 0.08
         ' adds 1.60 tax, for a total of 21.60.
