@@ -39,8 +39,8 @@ Public Class HangmanForm
                 LLabel.Click, ALabel.Click, MLabel.Click, NLabel.Click, TLabel.Click, _
                 ULabel.Click, VLabel.Click, WLabel.Click, XLabel.Click, YLabel.Click, ZLabel.Click
 
-        Const mclngLetters As Integer = 5 - 1
-        Const mclngIncorrectGuesses As Integer = 3
+        Const intLastLetter As Integer = 5 - 1
+        Const intMaxIncorrectGuesses As Integer = 3
 
         Dim lbl As Label
         Dim strGuess As String
@@ -57,7 +57,7 @@ Public Class HangmanForm
 
         strWord = WordLabel.Text
         ' The last index, 5 - 1, must match the word length checked when a new game starts.
-        For i = 0 To mclngLetters
+        For i = 0 To intLastLetter
             strGuess = mstrWord.Substring(i, 1)
             If strGuess = lbl.Text Then
                 ' Mid overwrites the character at 1-based position i + 1, so a repeated letter
@@ -80,7 +80,7 @@ Public Class HangmanForm
         Else
             IncorrectGuessLabel.Text = CStr(Val(IncorrectGuessLabel.Text) + 1)
             ' The round ends on exactly the third wrong guess.
-            If Val(IncorrectGuessLabel.Text) = mclngIncorrectGuesses Then
+            If Val(IncorrectGuessLabel.Text) = intMaxIncorrectGuesses Then
                 WordLabel.Text = "Game Over"
                 MessageBox.Show("Sorry, the word is " & mstrWord, "Hangman Game", _
                         MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -98,7 +98,7 @@ Public Class HangmanForm
 
     Private Sub FileNewMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles FileNewMenuItem.Click
-        Const mclngLength As Integer = 5
+        Const intWordLength As Integer = 5
 
         Dim ctl As Control
         Dim strWord As String
@@ -107,10 +107,10 @@ Public Class HangmanForm
         ' is uppercased. It replaces the word of the round under way only when it is valid.
         strWord = UCase(InputBox("Enter a 5-letter word", "Hangman Game"))
 
-        If strWord.Length = mclngLength Then
+        If strWord.Length = intWordLength Then
             mstrWord = strWord
             ' This shows every control again, including letters hidden in the last round.
-            For Each ctl In CType(Me, HangmanForm).Controls
+            For Each ctl In Me.Controls
                 ctl.Visible = True
             Next ctl
             WordLabel.Text = "-----"
