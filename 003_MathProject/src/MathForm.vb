@@ -5,10 +5,10 @@ Partial Public Class MathForm
 
 
     ''' <summary>
-    ''' _adds counts right answers and _subtracts counts wrong ones, whatever the operation. Both
-    ''' live only as long as the form.
+    ''' _correctCount counts right answers and _incorrectCount wrong ones, whatever the operation.
+    ''' Both live only as long as the form.
     ''' </summary>
-    Dim _adds, _subtracts As Integer
+    Dim _correctCount, _incorrectCount As Integer
 
     ' Main Subroutine
     Public Shared Sub Main()
@@ -33,10 +33,9 @@ Partial Public Class MathForm
         ' Procedure for generating random numbers - put these in the Num1Label and Num2Label
         Dim number1, number2 As Integer
         Dim generator As New Random
-        Dim TRUE_ As Boolean = True
 
         ' Generate two random numbers
-        If Grade1RadioButton.Checked = TRUE_ Then
+        If Grade1RadioButton.Checked = True Then
             ' Grade 1 numbers range 1-10
             number1 = generator.Next(1, 11)
             ' The upper bound of Next is exclusive, so 11 yields 1 to 10.
@@ -49,7 +48,7 @@ Partial Public Class MathForm
         End If
 
         ' For subtraction, the first number should be bigger
-        If SubtractionRadioButton.Checked = TRUE_ Then
+        If SubtractionRadioButton.Checked = True Then
             ' Swapping keeps a subtraction answer from going negative, e.g. 3 and 7 become 7 - 3 =
             ' 4. Equal numbers give 0.
             If number1 < number2 Then
@@ -97,7 +96,6 @@ Partial Public Class MathForm
         Dim number2 As Integer
         Dim enteredAnswer As Double
         Dim correctAnswer As Integer
-        Dim TRUE_ As Boolean = True
 
         ' Convert the strings in label and textboxes into numbers
         number1 = Val(Num1Label.Text) 'extracting the 1st number from the Num1Label
@@ -110,7 +108,7 @@ Partial Public Class MathForm
         enteredAnswer = Math.Round(Val(AnswerTextBox.Text)) 'extracting the entered answer from the AnswerTextBox
 
         ' Calculate the correct answer
-        If TRUE_ = AdditionRadioButton.Checked Then
+        If AdditionRadioButton.Checked = True Then
             ' Addition
             correctAnswer = number1 + number2
         Else
@@ -123,8 +121,8 @@ Partial Public Class MathForm
             ' if answer is correct
             ' Show the "Correct" image
             AnswerPictureBox.Image = HappyPictureBox.Image
-            ' Increment the value of correct answers: add 1 to _adds
-            _adds += 1
+            ' Increment the value of correct answers: add 1 to _correctCount
+            _correctCount += 1
             ' Clear the AnswerTextBox
             AnswerTextBox.Text = ""
             ' Generate two new random numbers
@@ -133,8 +131,8 @@ Partial Public Class MathForm
             ' if answer is incorrect
             ' Show the "Try Again!" image
             AnswerPictureBox.Image = NeutralPictureBox.Image
-            ' Increment the value of incorrect answers: add 1 to _subtracts
-            _subtracts += 1
+            ' Increment the value of incorrect answers: add 1 to _incorrectCount
+            _incorrectCount += 1
             ' Show a MessageBox with a Try Again! message
             MessageBox.Show("Try again!", "Math Practice", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Select All the text in the AnswerTextBox
@@ -145,14 +143,13 @@ Partial Public Class MathForm
         AnswerTextBox.Focus()
 
         ' Update the CorrectLabel and IncorrectLabel
-        CorrectLabel.Text = _adds
+        CorrectLabel.Text = _correctCount
         ' Both counts are refreshed after either branch.
-        IncorrectLabel.Text = _subtracts
+        IncorrectLabel.Text = _incorrectCount
     End Sub
 
     Private Sub SummaryCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheckBox.Click
-        Dim TRUE_ As Boolean = True
-        If SummaryCheckBox.Checked = TRUE_ Then
+        If SummaryCheckBox.Checked = True Then
             SummaryGroupBox.Visible = True
         Else
             SummaryGroupBox.Visible = False
