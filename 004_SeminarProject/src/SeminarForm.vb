@@ -205,13 +205,9 @@ Public Class SeminarForm
 
         'Print the seminar participant information.
 
-        Dim BlnExists As Boolean    'boolean variable
-
-        BlnExists = True    'set variable true
-
         ' Opening the file in Random mode creates it if it is missing, so existence is checked
         ' before printing.
-        If System.IO.File.Exists("preview.data") = BlnExists Then    'if file exists then
+        If System.IO.File.Exists("preview.data") Then    'if file exists then
             SeminarPrintDocument.Print()             'print
         Else    'else
             MessageBox.Show("File does not exist.", "Seminar Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -230,7 +226,7 @@ Public Class SeminarForm
         Dim YCoordinate As Integer  'integer to hold y coordinate
         Dim StrReport As String     'print the record
         Dim RecRead As ParticipantStruc      'fixed string
-        Dim ReportFont As New Font("courier new", CType(10, Single), FontStyle.Regular)    'one font for the page
+        Dim ReportFont As New Font("courier new", 10, FontStyle.Regular)    'one font for the page
 
         XCoordinate = 10    'pixels from left
         YCoordinate = 20    'pixels from top
