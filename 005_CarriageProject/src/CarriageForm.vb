@@ -18,12 +18,12 @@ Public Class CarriageForm
         'focus by using the tab and shift tab keys without needing to use
         'the mouse or clear the highlighting.
 
-        Dim Temp As TextBox
+        Dim Box As TextBox
 
         ' This cast holds because only text boxes are wired to this handler.
-        Temp = CType(sender, TextBox)
+        Box = CType(sender, TextBox)
 
-        Temp.SelectAll()
+        Box.SelectAll()
     End Sub
 
     Private Sub CarriageForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -33,7 +33,7 @@ Public Class CarriageForm
         'so it is important to inform the user.
 
         Dim Response As Integer
-        Dim Line As IO.StreamWriter
+        Dim Writer As IO.StreamWriter
 
         ' The form is shown first so the dialog appears over it and not on its own during Load.
         Me.Show()
@@ -44,8 +44,8 @@ Public Class CarriageForm
 
         If Response = DialogResult.Yes Then
             ' CreateText empties an existing preview.txt, which starts a new report.
-            Line = IO.File.CreateText("preview.txt")
-            Line.Close()
+            Writer = IO.File.CreateText("preview.txt")
+            Writer.Close()
         End If
 
     End Sub
@@ -54,21 +54,21 @@ Public Class CarriageForm
 
         'This method opens the output file and adds the data that the user has entered
         'to the existing list. Strings are formatted for readability as appropriate.
-        'The StreamWriter variable, Line, is declared separately. This is consistent with
+        'The StreamWriter variable, Writer, is declared separately. This is consistent with
         '.NET syntax and helps avoid too many line continuations.
-        Dim Line As IO.StreamWriter
+        Dim Writer As IO.StreamWriter
         Dim Item, Cost, EventDate As String
 
         Item = NameTextBox.Text
         Cost = Format(PriceTextBox.Text, "standard")
         EventDate = EventDateTimePicker.Text
         ' AppendText creates the file if it is missing, so adding works even after answering No.
-        Line = IO.File.AppendText("preview.txt")
+        Writer = IO.File.AppendText("preview.txt")
         ' The widths 30 and 34 match the print header, where "Event" plus 25 spaces is 30
         ' characters and "Date" plus 30 spaces is 34. Padding never cuts text, so a name over 30
         ' characters pushes the later columns right.
-        Line.WriteLine(Item.PadRight(30) & EventDate.PadRight(34) & Cost.PadLeft(5))
-        Line.Close()
+        Writer.WriteLine(Item.PadRight(30) & EventDate.PadRight(34) & Cost.PadLeft(5))
+        Writer.Close()
 
         NameTextBox.Text = ""
         PriceTextBox.Text = ""
@@ -81,10 +81,7 @@ Public Class CarriageForm
         'Check that a file exists with a valid report. If so, then it is ready to print
         'and the user may do so. Otherwise, display a message.
 
-        Dim Exists As New Boolean
-        Exists = True
-
-        If IO.File.Exists("preview.txt") = Exists Then
+        If IO.File.Exists("preview.txt") Then
             PrintedLines = 0
             ReportPrintDocument.Print()
         Else
@@ -98,8 +95,8 @@ Public Class CarriageForm
         'Print the report. This consists of a header and the text in the file.
 
         Dim X, Y As Integer
-        Dim Line As IO.StreamReader
-        Dim Line1 As String
+        Dim Reader As IO.StreamReader
+        Dim Line As String
         Dim TitleFont As New Font("courier new", 12)
         Dim ReportFont As New Font("courier new", 10)
 
@@ -115,25 +112,25 @@ Public Class CarriageForm
         e.Graphics.DrawString("-----" & Space(25) & "----" & Space(30) _
             & "-----", ReportFont, Brushes.Black, 10, 55)
 
-        Line = IO.File.OpenText("preview.txt")
+        Reader = IO.File.OpenText("preview.txt")
         For Count As Integer = 1 To PrintedLines    'skip the lines printed on earlier pages
-            Line.ReadLine()
+            Reader.ReadLine()
         Next
         X = 10
         ' Lines start below the dashes at 55 and step down by 15. Those that pass the bottom
         ' margin go on the next page, under the same header.
         Y = 70
 
-        Do While Line.Peek <> -1 And Y + 15 <= e.MarginBounds.Bottom
-            Line1 = Line.ReadLine
-            e.Graphics.DrawString(Line1, ReportFont, _
+        Do While Reader.Peek <> -1 And Y + 15 <= e.MarginBounds.Bottom
+            Line = Reader.ReadLine
+            e.Graphics.DrawString(Line, ReportFont, _
                 Brushes.Black, X, Y)
             Y = Y + 15
             PrintedLines = PrintedLines + 1
         Loop
-        e.HasMorePages = Line.Peek <> -1
+        e.HasMorePages = Reader.Peek <> -1
 
-        Line.Close()
+        Reader.Close()
         TitleFont.Dispose()
         ReportFont.Dispose()
 
